@@ -73,14 +73,14 @@ Partial Public Class RD
         End
     End Sub
 
-    Private Sub tEnc_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tEnc_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tEnc.DoubleClick
         tEnc.SelectAll()
         tEnc.Copy()
     End Sub
 
-    Private Sub tDec_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        tEnc.SelectAll()
-        tEnc.Copy()
+    Private Sub tDec_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tDec.DoubleClick
+        tDec.SelectAll()
+        tDec.Copy()
     End Sub
 
     Private Sub pLogo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pLogo.Click
