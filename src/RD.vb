@@ -18,7 +18,7 @@ Partial Public Class RD
 
     Private Sub bDeCode_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles bDeCode.Click
 
-        Dim ss As String, i As Integer, Cancelled As Boolean = False
+        Dim Decoded As String, i As Integer, Cancelled As Boolean = False
 
         i = 1
         While i <= Len(tEnc.Text) And Not Cancelled
@@ -50,10 +50,10 @@ Partial Public Class RD
                 End If
 
                 ' For "%41", Val("&H41") is 65 and Chr(65) is "A".
-                ss = ss & Chr(CInt(Val("&H" & Mid(tEnc.Text, i, 2))))
+                Decoded = Decoded & Chr(CInt(Val("&H" & Mid(tEnc.Text, i, 2))))
                 i = i + 2
             Else
-                ss = ss & Mid(tEnc.Text, i, 1)
+                Decoded = Decoded & Mid(tEnc.Text, i, 1)
                 i = i + 1
             End If
         End While
@@ -64,7 +64,7 @@ Partial Public Class RD
             tEnc.SelectionLength = 1
             tEnc.Focus()
         Else
-            tDec.Text = ss
+            tDec.Text = Decoded
             tDec.SelectAll()
         End If
     End Sub
