@@ -25,8 +25,7 @@ Partial Public Class RD
 
             If Mid(tEnc.Text, i, 1) = "%" Then
 
-                ' Mid is 1-based, so a % needs two characters after it. With length 5, a % at i=4
-                ' leaves 5-4=1 and is rejected here, with i still on the %.
+                ' Mid is 1-based, so a % needs two characters after it.
                 If Len(tEnc.Text) - i < 2 Then  'not enough digits after %
                     MsgBox("Encoding symbol with insufficient digits", MsgBoxStyle.Exclamation, "At the highlighted position...")
                     Cancelled = True
